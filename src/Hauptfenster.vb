@@ -13,6 +13,14 @@ Public Class Hauptfenster
         AddHandler cb_Drucken.Click, AddressOf cb_Drucken_Click_1
     End Sub
 
+    Private Sub Hauptfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        'Beim ersten Start die Reg Einträge erstellen
+        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker") Is Nothing Then
+            Regeintraege_erstellen()
+        End If
+        Drucker_aus_Reg_Auslesen()
+    End Sub
+
 #Region "  Checkboxen Gleichzeitig Abwählen "
     Private Sub chb_A0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chb_A0.Click
         ' The click has already toggled the box, so it is cleared and set again to force it
@@ -162,6 +170,88 @@ Public Class Hauptfenster
     End Sub
 #End Region
 
+#Region " Drucken "
+    Private Sub cb_Drucken_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If chb_Automatik.Checked = True Then
+            Automatik_Drucken()
+        ElseIf chb_A1.Checked = True Or chb_A2.Checked = True Or chb_A3.Checked = True Or chb_A4.Checked = True Then
+            'Gewähltes Format
+            oInventorApp = System.Runtime.InteropServices.Marshal.GetActiveObject("Inventor.Application")
+            oDoc = oInventorApp.ActiveDocument
+            oDrawDoc = oInventorApp.ActiveDocument
+            oSheets = oDrawDoc.ActiveSheet
+            If chb_A1.Checked = True Then Angepasst_Drucken(lbl_A1_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA1)
+            If chb_A2.Checked = True Then Angepasst_Drucken(lbl_A2_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA2)
+            If chb_A3.Checked = True Then Angepasst_Drucken(lbl_A3_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA3)
+            If chb_A4.Checked = True Then Angepasst_Drucken(lbl_A4_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA4)
+        End If
+        'PDF zusätzlich
+        If chb_PDF.Checked = True Then
+            Automatik_PDF()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Prints the active sheet on paper Papier with the settings from the registry: a larger sheet
+    ''' with its Konfiguration pair (paper first, A3-A0), otherwise with the Drucker_Auswahl settings.
+    ''' </summary>
+    Public Sub Angepasst_Drucken(ByVal Drucker As String, ByVal Papier As Inventor.PaperSizeEnum)
+        'Blatt und Papier als A0 bis A4
+        Dim Blatt As String = Mid(oSheets.Size.ToString, 2, 2)
+        Dim Format As String = Mid(Papier.ToString, 11, 2)
+        Dim Ausrichtung As Inventor.PrintOrientationEnum = Inventor.PrintOrientationEnum.kLandscapeOrientation
+        Dim Modus As Inventor.PrintScaleModeEnum = Inventor.PrintScaleModeEnum.kPrintCustomScale
+        Dim Faktor As Double = 1.0
+        Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
+        If Blatt Like "A#" And Blatt < Format Then
+            'Größeres Blatt einpassen
+            If Drucker_Key.GetValue(Format & "-" & Blatt & "_BE") = True Then
+                Modus = Inventor.PrintScaleModeEnum.kPrintBestFitScale
+            Else
+                Faktor = Drucker_Key.GetValue(Format & "-" & Blatt & "_FA")
+            End If
+            If Drucker_Key.GetValue(Format & "-" & Blatt & "_Hochformat") = True Then
+                Ausrichtung = Inventor.PrintOrientationEnum.kPortraitOrientation
+            End If
+        Else
+            'Einstellungen aus der Drucker_Auswahl
+            If Drucker_Key.GetValue("Modell-" & Format) = True Then
+                Modus = Inventor.PrintScaleModeEnum.kPrintFullScale
+            ElseIf Drucker_Key.GetValue("BE_" & Format) = True Then
+                Modus = Inventor.PrintScaleModeEnum.kPrintBestFitScale
+            Else
+                Faktor = Drucker_Key.GetValue("Faktor_" & Format)
+            End If
+            If Drucker_Key.GetValue(Format & "_Format_hoch") = True Then
+                Ausrichtung = Inventor.PrintOrientationEnum.kPortraitOrientation
+            End If
+        End If
+        Drucker_Key.Close()
+        Drucken(Drucker, Papier, Ausrichtung, Faktor, Modus)
+    End Sub
+
+    Public Sub Drucken(ByVal Drucker As String, ByVal Papier As Inventor.PaperSizeEnum, ByVal Ausrichtung As Inventor.PrintOrientationEnum, ByVal Faktor As Double, ByVal Modus As Inventor.PrintScaleModeEnum)
+        'Kein Drucker für dieses Format eingestellt
+        If Drucker = "" Then
+            Drucker_nicht_Vorhanden = MsgBox("Für dieses Format ist kein Drucker eingestellt. Druckerauswahl öffnen?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Drucker nicht vorhanden")
+            If Drucker_nicht_Vorhanden = MsgBoxResult.Yes Then
+                Drucker_Auswahl.Show()
+            End If
+            Exit Sub
+        End If
+        'Druckeinstellungen setzen und Drucken
+        Dim oPrintMgr As Inventor.DrawingPrintManager = oDrawDoc.PrintManager
+        oPrintMgr.Printer = Drucker
+        oPrintMgr.PaperSize = Papier
+        oPrintMgr.Orientation = Ausrichtung
+        oPrintMgr.ScaleMode = Modus
+        oPrintMgr.Scale = Faktor
+        oPrintMgr.NumberOfCopies = nud_Anzahl_Blaetter.Value
+        oPrintMgr.PrintRange = Inventor.PrintRangeEnum.kPrintCurrentSheet
+        oPrintMgr.SubmitPrint()
+    End Sub
+#End Region
+
 #Region " Drucker Konfig öffnen bzw. befüllen "
     Private Sub GroupBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.DoubleClick
         Konfiguration.Show()
@@ -186,6 +276,17 @@ Public Class Hauptfenster
         Drucker_Key.SetValue("A3-Drucker", "")
         Drucker_Key.SetValue("A4-Drucker", "")
         Drucker_Key.SetValue("PDF-Drucker", "")
+        'Standartwerte für die Konfiguration: Beste Einpassung
+        Drucker_Key.SetValue("A1-A0_BE", True)
+        Drucker_Key.SetValue("A2-A0_BE", True)
+        Drucker_Key.SetValue("A2-A1_BE", True)
+        Drucker_Key.SetValue("A3-A0_BE", True)
+        Drucker_Key.SetValue("A3-A1_BE", True)
+        Drucker_Key.SetValue("A3-A2_BE", True)
+        Drucker_Key.SetValue("A4-A0_BE", True)
+        Drucker_Key.SetValue("A4-A1_BE", True)
+        Drucker_Key.SetValue("A4-A2_BE", True)
+        Drucker_Key.SetValue("A4-A3_BE", True)
         Drucker_Key.Close()
     End Sub
 #End Region
