@@ -1,5 +1,4 @@
 Imports Inventor
-Imports Microsoft.Win32
 
 Public Class Druck_Tests
     Inherits Programm
@@ -18,14 +17,6 @@ Public Class Druck_Tests
         Hauptfenster().Drucker_aus_Reg_Auslesen()
         Return Fenster
     End Function
-
-    Private Shared Sub Setzen(ByVal ParamArray Werte() As Object)
-        Dim Schluessel = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
-        For i = 0 To Werte.Length - 1 Step 2
-            Schluessel.SetValue(Werte(i), Werte(i + 1))
-        Next
-        Schluessel.Close()
-    End Sub
 
     Private Shared Sub Pruefen(ByVal Nummer As Integer, ByVal Drucker As String, ByVal Papier As PaperSizeEnum, ByVal Ausrichtung As PrintOrientationEnum, ByVal Modus As PrintScaleModeEnum, ByVal Faktor As Double)
         Dim Auftrag = DrawingPrintManager.Auftraege(Nummer)
@@ -52,7 +43,7 @@ Public Class Druck_Tests
 
     <Fact>
     Public Sub Gleiches_oder_kleineres_Blatt_nach_Druckerauswahl()
-        Dim Fenster = Vorbereiten(DrawingSheetSizeEnum.kA3DrawingSheetSize, "A3-Drucker", "Laser", "Modell-A3", True, "A3-A0_BE", False)
+        Dim Fenster = Vorbereiten(DrawingSheetSizeEnum.kA3DrawingSheetSize, "A3-Drucker", "Laser", "Modell-A3", True)
         Feld(Fenster, "nud_Anzahl_Blaetter").Value = 2
         Klick(Fenster, "chb_A3")
         Klick(Fenster, "cb_Drucken")

@@ -18,7 +18,7 @@ Public Class Fenster_Tests
         Fenster.Close()
         Konfig.Close()
 
-        Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True).SetValue("A3-Drucker", "Laser")
+        Setzen("A3-Drucker", "Laser")
         Fenster = Starten()
         Assert.Equal("Laser", Feld(Fenster, "lbl_A3_Drucker").Text)
         Assert.Equal("", Feld(Fenster, "lbl_A4_Drucker").Text)

@@ -26,6 +26,15 @@ Public MustInherit Class Programm
         Return Fenster
     End Function
 
+    ' Werte paarweise (Name, Wert) in HKCU\Software\AW_Drucker schreiben
+    Protected Shared Sub Setzen(ByVal ParamArray Werte() As Object)
+        Dim Schluessel = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
+        For i = 0 To Werte.Length - 1 Step 2
+            Schluessel.SetValue(Werte(i), Werte(i + 1))
+        Next
+        Schluessel.Close()
+    End Sub
+
     Protected Shared Function Offen(ByVal Name As String) As Form
         Application.DoEvents()
         Return Application.OpenForms(Name)
