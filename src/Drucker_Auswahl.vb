@@ -79,7 +79,8 @@ Public Class Drucker_Auswahl
     'Abspeichern der Daten aus der Drucker_Auswahl in der Registry
     Private Sub cb_Auswahl_Speichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Auswahl_Speichern.Click
         Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software", True)
-        Drucker_Key.CreateSubKey("AW_Drucker")
+        Drucker_Key.CreateSubKey("AW_Drucker").Close()
+        Drucker_Key.Close()
         ' CreateSubKey on the Software key does not reopen AW_Drucker for the values. The subkey
         ' is opened again here with write access.
         Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)

@@ -15,8 +15,11 @@ Public Class Hauptfenster
 
     Private Sub Hauptfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'Beim ersten Start die Reg Einträge erstellen
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker") Is Nothing Then
+        Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker")
+        If Drucker_Key Is Nothing Then
             Regeintraege_erstellen()
+        Else
+            Drucker_Key.Close()
         End If
         Drucker_aus_Reg_Auslesen()
     End Sub
@@ -264,7 +267,7 @@ Public Class Hauptfenster
         'Reg Einträge Erstellen
         Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software", True)
         ' CreateSubKey opens the key if it already exists, so a repeated call does not fail.
-        Drucker_Key.CreateSubKey("AW_Drucker")
+        Drucker_Key.CreateSubKey("AW_Drucker").Close()
         Drucker_Key.Close()
         'Dann die Einträge setzen
         Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)

@@ -158,6 +158,7 @@ Public Class Konfiguration
             chb_A0_A2_Format_hoch.Checked = False
             chb_A0_A2_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A2 auf A1
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A2-A1_BE") = True Then
@@ -207,6 +208,7 @@ Public Class Konfiguration
             chb_A0_A3_Format_hoch.Checked = False
             chb_A0_A3_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A3 auf A1
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A3-A1_BE") = True Then
@@ -227,6 +229,7 @@ Public Class Konfiguration
             chb_A1_A3_Format_hoch.Checked = False
             chb_A1_A3_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A3 auf A2
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A3-A2_BE") = True Then
@@ -275,6 +278,7 @@ Public Class Konfiguration
             chb_A0_A4_Format_hoch.Checked = False
             chb_A0_A4_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A4 auf A1
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A4-A1_BE") = True Then
@@ -295,6 +299,7 @@ Public Class Konfiguration
             chb_A1_A4_Format_hoch.Checked = False
             chb_A1_A4_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A4 auf A2
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A4-A2_BE") = True Then
@@ -315,6 +320,7 @@ Public Class Konfiguration
             chb_A2_A4_Format_hoch.Checked = False
             chb_A2_A4_Format_quer.Checked = True
         End If
+        Drucker_Key.Close()
         'Standartwerte und angepasste Werte für Einpassung von A4 auf A3
         Drucker_Key = Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         If Drucker_Key.GetValue("A4-A3_BE") = True Then
