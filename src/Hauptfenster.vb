@@ -5,7 +5,7 @@ Public Class Hauptfenster
     Dim oInventorApp As Inventor.Application
     Dim oDoc As Inventor.Document
     Dim oDrawDoc As Inventor.DrawingDocument
-    Dim oSheets As Inventor.Sheet
+    Dim oSheet As Inventor.Sheet
     Dim Drucker_nicht_Vorhanden As MsgBoxResult
 
     Public Sub New()
@@ -122,11 +122,11 @@ Public Class Hauptfenster
         oDoc = oInventorApp.ActiveDocument
         ' The active document must be a drawing, otherwise this assignment throws.
         oDrawDoc = oInventorApp.ActiveDocument
-        oSheets = oDrawDoc.ActiveSheet
+        oSheet = oDrawDoc.ActiveSheet
         ' For an enum, GetHashCode returns its underlying integer, so the sheet size can be
         ' compared against DrawingSheetSizeEnum members; any size other than A0 to A4 matches no
         ' case and prints nothing.
-        Select Case oSheets.Size.GetHashCode
+        Select Case oSheet.Size.GetHashCode
             '######### A0 #########
             Case Inventor.DrawingSheetSizeEnum.kA0DrawingSheetSize
                 Drucken(lbl_PDF_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA0, Inventor.PrintOrientationEnum.kLandscapeOrientation, 1.0, Inventor.PrintScaleModeEnum.kPrintBestFitScale)
@@ -150,8 +150,8 @@ Public Class Hauptfenster
         oInventorApp = System.Runtime.InteropServices.Marshal.GetActiveObject("Inventor.Application")
         oDoc = oInventorApp.ActiveDocument
         oDrawDoc = oInventorApp.ActiveDocument
-        oSheets = oDrawDoc.ActiveSheet
-        Select Case oSheets.Size.GetHashCode
+        oSheet = oDrawDoc.ActiveSheet
+        Select Case oSheet.Size.GetHashCode
             '######### A0 #########
             Case Inventor.DrawingSheetSizeEnum.kA0DrawingSheetSize
                 Angepasst_Drucken(lbl_A0_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA0)
@@ -182,7 +182,7 @@ Public Class Hauptfenster
             oInventorApp = System.Runtime.InteropServices.Marshal.GetActiveObject("Inventor.Application")
             oDoc = oInventorApp.ActiveDocument
             oDrawDoc = oInventorApp.ActiveDocument
-            oSheets = oDrawDoc.ActiveSheet
+            oSheet = oDrawDoc.ActiveSheet
             If chb_A1.Checked = True Then Angepasst_Drucken(lbl_A1_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA1)
             If chb_A2.Checked = True Then Angepasst_Drucken(lbl_A2_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA2)
             If chb_A3.Checked = True Then Angepasst_Drucken(lbl_A3_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA3)
@@ -200,7 +200,7 @@ Public Class Hauptfenster
     ''' </summary>
     Public Sub Angepasst_Drucken(ByVal Drucker As String, ByVal Papier As Inventor.PaperSizeEnum)
         'Blatt und Papier als A0 bis A4
-        Dim Blatt As String = Mid(oSheets.Size.ToString, 2, 2)
+        Dim Blatt As String = Mid(oSheet.Size.ToString, 2, 2)
         Dim Format As String = Mid(Papier.ToString, 11, 2)
         Dim Ausrichtung As Inventor.PrintOrientationEnum = Inventor.PrintOrientationEnum.kLandscapeOrientation
         Dim Modus As Inventor.PrintScaleModeEnum = Inventor.PrintScaleModeEnum.kPrintCustomScale
