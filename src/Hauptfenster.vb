@@ -123,10 +123,8 @@ Public Class Hauptfenster
         ' The active document must be a drawing, otherwise this assignment throws.
         oDrawDoc = oInventorApp.ActiveDocument
         oSheet = oDrawDoc.ActiveSheet
-        ' For an enum, GetHashCode returns its underlying integer, so the sheet size can be
-        ' compared against DrawingSheetSizeEnum members; any size other than A0 to A4 matches no
-        ' case and prints nothing.
-        Select Case oSheet.Size.GetHashCode
+        ' Any size other than A0 to A4 matches no case and prints nothing.
+        Select Case oSheet.Size
             '######### A0 #########
             Case Inventor.DrawingSheetSizeEnum.kA0DrawingSheetSize
                 Drucken(lbl_PDF_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA0, Inventor.PrintOrientationEnum.kLandscapeOrientation, 1.0, Inventor.PrintScaleModeEnum.kPrintBestFitScale)
@@ -151,7 +149,7 @@ Public Class Hauptfenster
         oDoc = oInventorApp.ActiveDocument
         oDrawDoc = oInventorApp.ActiveDocument
         oSheet = oDrawDoc.ActiveSheet
-        Select Case oSheet.Size.GetHashCode
+        Select Case oSheet.Size
             '######### A0 #########
             Case Inventor.DrawingSheetSizeEnum.kA0DrawingSheetSize
                 Angepasst_Drucken(lbl_A0_Drucker.Text, Inventor.PaperSizeEnum.kPaperSizeA0)
