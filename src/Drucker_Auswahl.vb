@@ -6,7 +6,7 @@ Public Class Drucker_Auswahl
     Dim Drucker_Key As RegistryKey
 
     'Vorbelegen der Druckerauswahlbox mit den Werten aus der Registry
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Drucker_Auswahl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Drucker_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AW_Drucker", True)
         ' On first use the key does not exist. The controls keep their designer defaults: factor 1
         ' and no scale or orientation chosen.
@@ -67,12 +67,12 @@ Public Class Drucker_Auswahl
     End Sub
 
     'Einlesen der Druckerinstallation
-    Private Sub Drucker_initialisierung(ByVal sender)
+    Private Sub Drucker_initialisierung(ByVal Auswahlbox)
         'Read all printers
         For i As Integer = 0 To PrinterSettings.InstalledPrinters.Count - 1 
             ' Each entry is a printer name. The same full list is added to every combo box.
             Dim Drucker As String = PrinterSettings.InstalledPrinters.Item(i) 
-            sender.Items.Add(Drucker) 
+            Auswahlbox.Items.Add(Drucker)
         Next
      End Sub
 
