@@ -131,25 +131,24 @@ Public Class Drucker_Auswahl
         End If
     End Sub
     'Gegenseitiges deaktivieren der HochQuer Formate
-    Private Sub Hochformat_Quer(ByVal wert1, ByVal wert2)
+    Private Sub Hochformat_Quer(ByVal rot_hoch, ByVal rot_quer)
         ' Orientation radios sit in the outer group box, apart from the scale radios. Only this
         ' routine keeps portrait and landscape exclusive when values are set from code.
-        If wert1.Checked = True Then
-            wert2.Checked = False
+        If rot_hoch.Checked = True Then
+            rot_quer.Checked = False
         Else
-            wert1.Checked = False
-            wert2.Checked = True
+            rot_hoch.Checked = False
+            rot_quer.Checked = True
         End If
     End Sub
     'Faktor Ausblenden
-    Private Sub Faktor_Ausblenden(ByVal wert1, ByVal wert2, ByVal wert3, ByVal wert4)
-        ' The parameters are untyped, so every member access is late bound. The order is the 1:1
-        ' radio, the best-fit radio, the factor box, then the Faktor radio.
-        If wert1.Checked = True Or wert2.checked = True Then
-            wert3.Enabled = False
+    Private Sub Faktor_Ausblenden(ByVal rot_Modell, ByVal rot_BE, ByVal num_Faktor, ByVal rot_Faktor)
+        ' The parameters are untyped, so every member access is late bound.
+        If rot_Modell.Checked = True Or rot_BE.Checked = True Then
+            num_Faktor.Enabled = False
         Else
-            wert3.Enabled = True
-            wert4.Checked = True
+            num_Faktor.Enabled = True
+            rot_Faktor.Checked = True
         End If
 
     End Sub

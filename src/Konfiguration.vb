@@ -478,12 +478,12 @@ Public Class Konfiguration
     ''' argument without these members fails only when this runs. While best fit is checked the
     ''' factor field is disabled but keeps its value, and the save still writes that value.
     ''' </summary>
-    Private Sub Einpassen(ByVal wert1, ByVal wert2)
-        If wert1.Checked = True Then
-            wert2.Enabled = False
+    Private Sub Einpassen(ByVal chb_BE, ByVal nud_Faktor)
+        If chb_BE.Checked = True Then
+            nud_Faktor.Enabled = False
         Else
 
-            wert2.Enabled = True
+            nud_Faktor.Enabled = True
         End If
     End Sub
 
@@ -493,15 +493,15 @@ Public Class Konfiguration
     ''' sees the new state. Checking the box clears its partner. Unchecking an already checked box
     ''' leaves it cleared and checks the partner, so the pair never ends up with both boxes off.
     ''' </summary>
-    Private Sub Hochformat_Quer(ByVal wert1, ByVal wert2)
+    Private Sub Hochformat_Quer(ByVal chb_Angeklickt, ByVal chb_Partner)
         'diese Funktion übernimmt die Auswahl der 2 Layoutmöglichkeiten für die einzelnen Formate
-        If wert1.Checked = True Then
-            wert2.Checked = False
+        If chb_Angeklickt.Checked = True Then
+            chb_Partner.Checked = False
         Else
             ' Setting Checked in code raises CheckedChanged but not Click, so these assignments do
             ' not re-enter this method through the Click handlers.
-            wert1.Checked = False
-            wert2.Checked = True
+            chb_Angeklickt.Checked = False
+            chb_Partner.Checked = True
         End If
     End Sub
 
